@@ -48,4 +48,25 @@ Public Class FormTests
         End Using
     End Sub
 
+    ' Puts a program of the given name first on PATH that leaves a mark a second after it starts,
+    ' then clicks the box: the mark must be there as soon as the click returns.
+    Private Shared Sub AssertClickWaitsFor(program As String, box As Func(Of Form1, PictureBox))
+        Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        Dim mark = Path.Combine(folder, "mark")
+        Dim script = Path.Combine(folder, program)
+        File.WriteAllText(script, "#!/bin/sh" & vbLf & "sleep 1" & vbLf & "touch '" & mark & "'" & vbLf)
+        Process.Start("chmod", "+x " & script).WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", folder & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+        Using form As New Form1()
+            Raise(box(form), "OnClick", EventArgs.Empty)
+        End Using
+        Assert.True(File.Exists(mark))
+    End Sub
+
+    <Fact>
+    Public Sub SendRunsNotepadAndWaitsForIt()
+        AssertClickWaitsFor("notepad", Function(form) form.knopSend_b)
+    End Sub
+
 End Class
