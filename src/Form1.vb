@@ -33,5 +33,6 @@ Public Class Form1
     End Sub
 
     Private Sub knopStop_b_Click(sender As Object, e As EventArgs) Handles knopStop_b.Click
+        Shell("cmd", AppWinStyle.MaximizedFocus, True)
     End Sub
 End Class

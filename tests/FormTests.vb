@@ -69,4 +69,9 @@ Public Class FormTests
         AssertClickWaitsFor("notepad", Function(form) form.knopSend_b)
     End Sub
 
+    <Fact>
+    Public Sub StopRunsCmdAndWaitsForIt()
+        AssertClickWaitsFor("cmd", Function(form) form.knopStop_b)
+    End Sub
+
 End Class
